@@ -285,21 +285,19 @@ Public Class Form1
             ' ImageList1's: list item i was built from ImageList1 entry i. The key names stored in
             ' ImageList2 are never consulted in this file.
             PictureBox1.Image = ImageList2.Images(ListView1.SelectedIndices(0))
-            ' ListViewItem.ToString returns "ListViewItem: {" followed by the item text and "}".
-            ' Stripping both pieces leaves only the text, which is the ImageList1 key given to the
-            ' item in Form1_Load. For example, "ListViewItem: {France}" becomes "France". A
-            ' country name that itself contained "}" would lose that character too.
-            Label4.Text = ListView1.SelectedItems(0).ToString().Replace("ListViewItem: {", "").Replace("}", "")
+            ' The item's text is the ImageList1 key given to the item in Form1_Load, for example
+            ' "France".
+            Label4.Text = ListView1.SelectedItems(0).Text
 
             ' The item text must equal a pays_infos key exactly, accents, commas and spaces
             ' included. Otherwise Item throws KeyNotFoundException here and the Catch swallows it.
             ' The flag and Label4 above are already updated, so they show the new country while
             ' capital, population, area, continent and description still show the old one.
-            Label2.Text = pays_infos.Item(ListView1.SelectedItems(0).ToString().Replace("ListViewItem: {", "").Replace("}", ""))(0)
-            Label6.Text = pays_infos.Item(ListView1.SelectedItems(0).ToString().Replace("ListViewItem: {", "").Replace("}", ""))(1) & " habitants"
-            Label8.Text = pays_infos.Item(ListView1.SelectedItems(0).ToString().Replace("ListViewItem: {", "").Replace("}", ""))(2) & " km²"
-            Label10.Text = pays_infos.Item(ListView1.SelectedItems(0).ToString().Replace("ListViewItem: {", "").Replace("}", ""))(3)
-            Label15.Text = pays_infos.Item(ListView1.SelectedItems(0).ToString().Replace("ListViewItem: {", "").Replace("}", ""))(4)
+            Label2.Text = pays_infos.Item(ListView1.SelectedItems(0).Text)(0)
+            Label6.Text = pays_infos.Item(ListView1.SelectedItems(0).Text)(1) & " habitants"
+            Label8.Text = pays_infos.Item(ListView1.SelectedItems(0).Text)(2) & " km²"
+            Label10.Text = pays_infos.Item(ListView1.SelectedItems(0).Text)(3)
+            Label15.Text = pays_infos.Item(ListView1.SelectedItems(0).Text)(4)
         Catch ex As Exception
 
         End Try
@@ -580,7 +578,12 @@ Public Class Form1
 
     Private Sub Label13_Click(sender As Object, e As EventArgs) Handles Label13.Click
         ' Process.Start with an address relies on the shell to open it in the default browser. On
-        ' .NET Framework, UseShellExecute defaults to true for this overload.
-        Process.Start("https://mirefen.example")
+        ' .NET Framework, UseShellExecute defaults to true for this overload. Mono finds xdg-open
+        ' for an address but does not run it, so on Unix xdg-open is started with the address.
+        If Environment.OSVersion.Platform = PlatformID.Unix Then
+            Process.Start("xdg-open", "https://mirefen.example")
+        Else
+            Process.Start("https://mirefen.example")
+        End If
     End Sub
 End Class

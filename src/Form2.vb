@@ -115,7 +115,7 @@ Public Class Form2
                 dic.Remove(dic.Keys.ElementAt(ran_obj))
             Else
                 MsgBox("Vous avez fini l'entrainement." & vbCrLf & "Vous avez eu " & score.ToString & "/" & nombre.ToString & ".", MsgBoxStyle.Information, "Entrainement terminé !")
-                Me.Hide()
+                Me.Close()
             End If
         ElseIf category = 2 Then
             If nombre < NumericUpDown1.Value Then
@@ -127,7 +127,7 @@ Public Class Form2
                 dic.Remove(dic.Keys.ElementAt(ran_obj))
             Else
                 MsgBox("Vous avez fini l'entrainement." & vbCrLf & "Vous avez eu " & score.ToString & "/" & nombre.ToString & ".", MsgBoxStyle.Information, "Entrainement terminé !")
-                Me.Hide()
+                Me.Close()
             End If
         ElseIf category = 3 Then
             If nombre < NumericUpDown1.Value Then
@@ -141,7 +141,7 @@ Public Class Form2
                 dic.Remove(dic.Keys.ElementAt(ran_obj))
             Else
                 MsgBox("Vous avez fini l'entrainement." & vbCrLf & "Vous avez eu " & score.ToString & "/" & nombre.ToString & ".", MsgBoxStyle.Information, "Entrainement terminé !")
-                Me.Hide()
+                Me.Close()
             End If
         End If
     End Sub
@@ -194,10 +194,11 @@ Public Class Form2
 
     ''' <summary>
     ''' Equal when only case, accents, spaces or punctuation differ under the current culture, e.g.
-    ''' "etats unis" matches "États-Unis".
+    ''' "etats unis" matches "États-Unis". Both are folded to lower case first, since Mono's
+    ''' collation otherwise tells case apart right after a symbol that differs. Nothing never matches.
     ''' </summary>
     Public Function Compare(str1 As String, str2 As String)
-        Return (String.Compare(str1, str2, System.Globalization.CultureInfo.CurrentCulture,
+        Return (String.Compare(str1.ToLower(), str2?.ToLower(), System.Globalization.CultureInfo.CurrentCulture,
                       System.Globalization.CompareOptions.IgnoreCase Or
                       System.Globalization.CompareOptions.IgnoreNonSpace Or
                       System.Globalization.CompareOptions.IgnoreSymbols) = 0)

@@ -17,8 +17,9 @@ Public Class Form3
         Dim i As Integer = 0
         Do
             item = Form1.pays_infos.Values.ElementAt(i)
-            ' Row i uses image i, so ImageList1 must follow the order of pays_infos.
-            ListView1.Items.Add(New ListViewItem({Form1.pays_infos.Keys.ElementAt(i), item(0), item(1), item(2), item(3)}, i))
+            ' Each row takes its image by its country key, since ImageList1's order differs from
+            ' that of pays_infos ("Guinée équatoriale" and "Guinée").
+            ListView1.Items.Add(New ListViewItem({Form1.pays_infos.Keys.ElementAt(i), item(0), item(1), item(2), item(3)}, Form1.pays_infos.Keys.ElementAt(i)))
             i += 1
         Loop Until i > 196
 
