@@ -17,6 +17,16 @@ Public Class StartTests
         Return table.Items.Cast(Of ListViewItem)().Select(Function(row) row.SubItems(index).Text).ToArray()
     End Function
 
+    ''' <summary>Opens the table window from the main window's button, as a user does.</summary>
+    Private Shared Function OpenTable() As ListView
+        Ui.Start().Button19.PerformClick()
+        Return PaysDuMonde.My.MyProject.Forms.Form3.ListView1
+    End Function
+
+    Private Shared Sub ClickHeader(table As ListView, index As Integer)
+        Ui.Invoke(table, GetType(ListView), "OnColumnClick", New ColumnClickEventArgs(index))
+    End Sub
+
     Private Shared Function Numbers(texts As String()) As Decimal()
         Return texts.Select(Function(t) Decimal.Parse(t.Replace(" ", "").Replace(",", "."), Globalization.CultureInfo.InvariantCulture)).ToArray()
     End Function
@@ -24,21 +34,19 @@ Public Class StartTests
     <Fact>
     Public Sub TableSortsByPopulationAscendingThenDescending()
         Ui.Run(Sub()
-                   Dim main = Ui.Start()
-                   main.Button19.PerformClick()
-                   Dim table = PaysDuMonde.My.MyProject.Forms.Form3.ListView1
+                   Dim table = OpenTable()
                    Assert.Equal(197, table.Items.Count)
                    ' Each row shows its own country's flag, "Guinée" and "Guinée équatoriale" included.
                    Assert.All(table.Items.Cast(Of ListViewItem)(), Sub(row) Assert.Equal(row.Text, row.ImageKey))
 
-                   Ui.Invoke(table, GetType(ListView), "OnColumnClick", New ColumnClickEventArgs(2))
+                   ClickHeader(table, 2)
                    Dim population = Numbers(Column(table, 2))
                    Assert.Equal(population.OrderBy(Function(n) n), population)
                    Assert.Equal("Vatican", table.Items(0).Text)
                    Dim names = Column(table, 0).ToList()
                    Assert.True(names.IndexOf("Tuvalu") < names.IndexOf("Djibouti"))
 
-                   Ui.Invoke(table, GetType(ListView), "OnColumnClick", New ColumnClickEventArgs(2))
+                   ClickHeader(table, 2)
                    population = Numbers(Column(table, 2))
                    Assert.Equal(population.OrderByDescending(Function(n) n), population)
                    Assert.Equal("Chine", table.Items(0).Text)
@@ -48,17 +56,15 @@ Public Class StartTests
     <Fact>
     Public Sub TableSortsAreaWithDecimalCommaAndTextColumnsAsText()
         Ui.Run(Sub()
-                   Dim main = Ui.Start()
-                   main.Button19.PerformClick()
-                   Dim table = PaysDuMonde.My.MyProject.Forms.Form3.ListView1
+                   Dim table = OpenTable()
 
-                   Ui.Invoke(table, GetType(ListView), "OnColumnClick", New ColumnClickEventArgs(3))
+                   ClickHeader(table, 3)
                    Dim area = Numbers(Column(table, 3))
                    Assert.Equal(area.OrderBy(Function(n) n), area)
                    Assert.Equal("0,44", table.Items(0).SubItems(3).Text)
                    Assert.Equal("2", table.Items(1).SubItems(3).Text)
 
-                   Ui.Invoke(table, GetType(ListView), "OnColumnClick", New ColumnClickEventArgs(1))
+                   ClickHeader(table, 1)
                    Dim capitals = Column(table, 1)
                    Assert.Equal(capitals.OrderByDescending(Function(t) t, StringComparer.CurrentCulture), capitals)
                End Sub)
