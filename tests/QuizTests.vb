@@ -47,7 +47,7 @@ Public Class QuizTests
                                         Assert.Equal("Score : 1/1", quiz.ToolStripStatusLabel2.Text)
 
                                         Dim country = CountryOf(main, Ui.Asked(quiz))
-                                        quiz.TextBox1.Text = Ui.Asked(quiz)
+                                        quiz.TextBox1.Text = "Lyon"
                                         Ui.PressKey(quiz.TextBox1, Enter)
                                         Assert.Equal("Le bonne réponse était " & country, quiz.ToolStripStatusLabel1.Text)
                                         Assert.Equal("Score : 1/2", quiz.ToolStripStatusLabel2.Text)
