@@ -34,7 +34,6 @@ Public Class ThemeTests
                        Assert.Equal(If(dark, "sombre", "clair"), New PaysDuMonde.My.MySettings().mode)
 
                        ' The next start reads the saved value.
-                       PaysDuMonde.My.MySettings.Default.mode = Nothing
                        PaysDuMonde.My.MySettings.Default.Reload()
                        main = Ui.Start()
                        Assert.Equal(dark, main.CheckBox1.Checked)
