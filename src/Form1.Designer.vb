@@ -534,12 +534,12 @@ Partial Class Form1
         '
         'Label15
         '
-        Me.Label15.AutoSize = True
+        Me.Label15.AutoSize = False
         Me.Label15.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label15.Location = New System.Drawing.Point(77, 231)
         Me.Label15.MaximumSize = New System.Drawing.Size(228, 0)
         Me.Label15.Name = "Label15"
-        Me.Label15.Size = New System.Drawing.Size(89, 13)
+        Me.Label15.Size = New System.Drawing.Size(228, 100)
         Me.Label15.TabIndex = 15
         Me.Label15.Text = "Vive la France"
         '

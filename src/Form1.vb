@@ -314,18 +314,21 @@ Public Class Form1
         Dim params As String() = {"capitales", "tous"}
         Dim form2 As Form2 = New Form2(params)
         form2.ShowDialog()
+        form2.Dispose()
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         Dim params As String() = {"pays", "tous"}
         Dim form2 As Form2 = New Form2(params)
         form2.ShowDialog()
+        form2.Dispose()
     End Sub
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         Dim params As String() = {"drapeaux", "tous"}
         Dim form2 As Form2 = New Form2(params)
         form2.ShowDialog()
+        form2.Dispose()
     End Sub
 
     ''' <summary>
@@ -336,30 +339,35 @@ Public Class Form1
         Dim params As String() = {"capitales", "Afrique"}
         Dim form2 As Form2 = New Form2(params)
         form2.ShowDialog()
+        form2.Dispose()
     End Sub
 
     Private Sub Button12_Click(sender As Object, e As EventArgs) Handles Button12.Click
         Dim params As String() = {"capitales", "Amérique"}
         Dim form2 As Form2 = New Form2(params)
         form2.ShowDialog()
+        form2.Dispose()
     End Sub
 
     Private Sub Button11_Click(sender As Object, e As EventArgs) Handles Button11.Click
         Dim params As String() = {"capitales", "Asie"}
         Dim form2 As Form2 = New Form2(params)
         form2.ShowDialog()
+        form2.Dispose()
     End Sub
 
     Private Sub Button10_Click(sender As Object, e As EventArgs) Handles Button10.Click
         Dim params As String() = {"capitales", "Europe"}
         Dim form2 As Form2 = New Form2(params)
         form2.ShowDialog()
+        form2.Dispose()
     End Sub
 
     Private Sub Button9_Click(sender As Object, e As EventArgs) Handles Button9.Click
         Dim params As String() = {"capitales", "Océanie"}
         Dim form2 As Form2 = New Form2(params)
         form2.ShowDialog()
+        form2.Dispose()
     End Sub
 
     ''' <summary>
@@ -370,30 +378,35 @@ Public Class Form1
         Dim params As String() = {"pays", "Afrique"}
         Dim form2 As Form2 = New Form2(params)
         form2.ShowDialog()
+        form2.Dispose()
     End Sub
 
     Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click
         Dim params As String() = {"pays", "Amérique"}
         Dim form2 As Form2 = New Form2(params)
         form2.ShowDialog()
+        form2.Dispose()
     End Sub
 
     Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
         Dim params As String() = {"pays", "Asie"}
         Dim form2 As Form2 = New Form2(params)
         form2.ShowDialog()
+        form2.Dispose()
     End Sub
 
     Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
         Dim params As String() = {"pays", "Europe"}
         Dim form2 As Form2 = New Form2(params)
         form2.ShowDialog()
+        form2.Dispose()
     End Sub
 
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
         Dim params As String() = {"pays", "Océanie"}
         Dim form2 As Form2 = New Form2(params)
         form2.ShowDialog()
+        form2.Dispose()
     End Sub
 
     ''' <summary>
@@ -404,30 +417,35 @@ Public Class Form1
         Dim params As String() = {"drapeaux", "Afrique"}
         Dim form2 As Form2 = New Form2(params)
         form2.ShowDialog()
+        form2.Dispose()
     End Sub
 
     Private Sub Button17_Click(sender As Object, e As EventArgs) Handles Button17.Click
         Dim params As String() = {"drapeaux", "Amérique"}
         Dim form2 As Form2 = New Form2(params)
         form2.ShowDialog()
+        form2.Dispose()
     End Sub
 
     Private Sub Button16_Click(sender As Object, e As EventArgs) Handles Button16.Click
         Dim params As String() = {"drapeaux", "Asie"}
         Dim form2 As Form2 = New Form2(params)
         form2.ShowDialog()
+        form2.Dispose()
     End Sub
 
     Private Sub Button15_Click(sender As Object, e As EventArgs) Handles Button15.Click
         Dim params As String() = {"drapeaux", "Europe"}
         Dim form2 As Form2 = New Form2(params)
         form2.ShowDialog()
+        form2.Dispose()
     End Sub
 
     Private Sub Button14_Click(sender As Object, e As EventArgs) Handles Button14.Click
         Dim params As String() = {"drapeaux", "Océanie"}
         Dim form2 As Form2 = New Form2(params)
         form2.ShowDialog()
+        form2.Dispose()
     End Sub
 
     Private Sub Button19_Click(sender As Object, e As EventArgs) Handles Button19.Click

@@ -22,6 +22,13 @@ Public Class MainWindowTests
                    Assert.Equal("Europe", main.Label10.Text)
                    Assert.Equal(main.pays_infos("Vatican")(4), main.Label15.Text)
                    Assert.NotNull(main.PictureBox1.Image)
+
+                   ' Togo's description, the longest, shows whole, wrapped at the label's width.
+                   Choose(main, "Togo")
+                   Assert.Equal(main.pays_infos("Togo")(4), main.Label15.Text)
+                   Dim wrapped = TextRenderer.MeasureText(main.Label15.Text, main.Label15.Font, New Size(main.Label15.Width, 0), TextFormatFlags.WordBreak)
+                   Assert.InRange(wrapped.Height, 1, main.Label15.Height)
+                   Assert.InRange(main.Label15.Right, 0, main.GroupBox1.Width)
                End Sub)
     End Sub
 

@@ -11,7 +11,9 @@ Public Class QuizTests
     Public Sub CapitalsQuizScoresAndEndsWithAMessage()
         Ui.Run(Sub()
                    Dim main = Ui.Start()
+                   Dim shown As PaysDuMonde.Form2 = Nothing
                    Ui.WhenQuizShows(Sub(quiz)
+                                        shown = quiz
                                         Ui.Begin(quiz, 2)
                                         Assert.StartsWith("Quel est la capitale de ", quiz.Label1.Text)
                                         quiz.TextBox1.Text = main.pays_infos(Ui.Asked(quiz))(0).ToUpper()
@@ -29,8 +31,9 @@ Public Class QuizTests
                                         Assert.False(quiz.Visible)
                                     End Sub)
                    main.Button1.PerformClick()
-                   ' The main window is usable again.
+                   ' The main window is usable again, and the closed quiz window is disposed.
                    Assert.True(main.Enabled)
+                   Assert.True(shown.IsDisposed)
                End Sub)
     End Sub
 

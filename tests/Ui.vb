@@ -12,7 +12,6 @@ Friend Module Ui
     Private boxTicker, quizTicker As Timer
     Private pending As Action(Of PaysDuMonde.Form2)
     Private failure As Exception
-    Private ReadOnly driven As New List(Of Form)
 
     ''' <summary>What the next message boxes are answered with.</summary>
     Friend Answer As DialogResult = DialogResult.OK
@@ -52,9 +51,6 @@ Friend Module Ui
                              err = ex
                          Finally
                              pending = Nothing
-                             ' Mono's finalizer of an undisposed dialog fails when the runner unloads.
-                             driven.ForEach(Sub(f) f.Dispose())
-                             driven.Clear()
                              done.Set()
                          End Try
                      End Sub)
@@ -82,7 +78,6 @@ Friend Module Ui
             If f.Visible AndAlso TypeOf f Is PaysDuMonde.Form2 AndAlso pending IsNot Nothing Then
                 Dim drive = pending
                 pending = Nothing
-                driven.Add(f)
                 Try
                     drive(CType(f, PaysDuMonde.Form2))
                 Catch ex As Exception
