@@ -61,8 +61,7 @@ Public Class Form2
     End Sub
 
     Private Sub TextBox1_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextBox1.KeyPress
-        ' 13 is Enter and 27 is Escape.
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             If category = 1 Then
                 verif(TextBox1.Text, capitale)
             ElseIf category = 2 Then
@@ -70,7 +69,7 @@ Public Class Form2
             ElseIf category = 3 Then
                 verif(TextBox1.Text, pays)
             End If
-        ElseIf Asc(e.KeyChar) = 27 Then
+        ElseIf Asc(e.KeyChar) = Keys.Escape Then
             If MsgBox("Voulez-vous vraiment arrêter l'entrainement ?", MsgBoxStyle.Question + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                 Me.Close()
             End If

@@ -1,7 +1,7 @@
 Public Class QuizTests
 
-    Private Const Enter As Char = ChrW(13)
-    Private Const Escape As Char = ChrW(27)
+    Private Const Enter As Char = ChrW(Keys.Enter)
+    Private Const Escape As Char = ChrW(Keys.Escape)
 
     Private Shared Function CountryOf(main As PaysDuMonde.Form1, capital As String) As String
         Return main.pays_infos.First(Function(entry) entry.Value(0) = capital).Key
